@@ -88,6 +88,9 @@ Partial Public Class Form1
 #End Region
 
 #Region "TOOLS - Kalender"
+    Private Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
+    Private lngAmtTime As Integer
+    Private lngAmtTime2 As Integer
     Private Sub txtCsec_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCsec.TextChanged
         If txtCsec.Text = "" Then txtCsec.Text = 0
 

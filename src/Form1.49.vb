@@ -67,6 +67,65 @@ Partial Public Class Form1
     Private m_txtMPlasma() As TextBox
     Private m_txtMKSchild() As TextBox
     Private m_txtMGSchild() As TextBox
+    Private m_LblPlan() As Label
+    Private m_LblAMet() As Label
+    Private m_LblAKrist() As Label
+    Private m_LblADeut() As Label
+    Private m_TextPTemp() As TextBox
+    Private m_TextKGala() As TextBox
+    Private m_TextKSys() As TextBox
+    Private m_TextKPlan() As TextBox
+    Private m_LblPlan2() As Label
+    Private m_LblPlan3() As Label
+    Private m_LblFMet() As Label
+    Private m_LblFKrist() As Label
+    Private m_LblFDeut() As Label
+    Private m_LblFSinn() As Label
+    Private m_lblEPlan3() As Label
+    Private m_lblEMet() As Label
+    Private m_lblEKrist() As Label
+    Private m_lblEDeut() As Label
+    Private m_lblESol() As Label
+    Private m_lblEFus() As Label
+    Private m_lblESoSa() As Label
+    Private m_lblEGesEn() As Label
+    Private m_lblEFehlSat() As Label
+    Private m_lblPunkteP() As Label
+    Private m_lblPForsch() As Label
+    Private m_lblPFlotte() As Label
+    Private m_lblPlanF() As Label
+    Private m_TextFlKlTrans() As TextBox
+    Private m_TextFlGlTrans() As TextBox
+    Private m_TextFlLJgr() As TextBox
+    Private m_TextFlSJgr() As TextBox
+    Private m_TextFlKreu() As TextBox
+    Private m_TextFlSchl() As TextBox
+    Private m_TextFlBomb() As TextBox
+    Private m_TextFlZerst() As TextBox
+    Private m_TextFlRip() As TextBox
+    Private m_TextFlKolo() As TextBox
+    Private m_TextFlRec() As TextBox
+    Private m_TextFlSpio() As TextBox
+    Private m_LblFlGes() As Label
+    Private m_lblMondN() As Label
+    Private m_lblMondFN() As Label
+    Private m_lblMondVN() As Label
+    Private m_lblMScanber() As Label
+    Private m_lblMFelder() As Label
+    Private m_txtMGroesse() As TextBox
+    Private m_txtMKTrans() As TextBox
+    Private m_txtMGTrans() As TextBox
+    Private m_txtMLJgr() As TextBox
+    Private m_txtMSJgr() As TextBox
+    Private m_txtMKreuz() As TextBox
+    Private m_txtMSchlacht() As TextBox
+    Private m_txtMBomber() As TextBox
+    Private m_txtMZerst() As TextBox
+    Private m_txtMRip() As TextBox
+    Private m_txtMKolos() As TextBox
+    Private m_txtMRec() As TextBox
+    Private m_txtMSpio() As TextBox
+    Private m_LblLang() As Label
 #End Region
 #End Region
 #Region "Optionen"
