@@ -191,7 +191,7 @@ Partial Public Class Form1
             'Solargw
             PkteSolgw = ((75 * (1.5 ^ Val(m_TextPSo(i).Text))) + ((30 * (1 - (1.5 ^ Val(m_TextPSo(i).Text)))) / -0.5))
             'Fusionsgw
-            PkteFugw = ((900 * (1 - (1.8 ^ Val(m_TextPFu(i).Text)))) / -0.8) + ((360 * (1 - (1.8 ^ Val(m_TextPFu(i).Text)))) / -0.5)
+            PkteFugw = ((900 * (1 - (1.8 ^ Val(m_TextPFu(i).Text)))) / -0.8) + ((360 * (1 - (1.8 ^ Val(m_TextPFu(i).Text)))) / -0.8)
             'Roboter
             PkteRo = (((2 ^ Val(m_TextPRo(i).Text)) * 520) - 520)
             'Nanitenfabrik
@@ -248,7 +248,7 @@ Partial Public Class Form1
                 'Mondbasis
                 PkteGeb = (((2 ^ Val(m_txtMBasis(i).Text)) * 60000) - 60000)
                 'Phalanx
-                PkteBasis = (((2 ^ Val(m_txtMphala(i).Text)) * 6000) - 60000)
+                PkteBasis = (((2 ^ Val(m_txtMphala(i).Text)) * 60000) - 60000)
                 'Sprungtor
                 PkteSprung = (((2 ^ Val(m_txtMSprungt(i).Text)) * 6000000) - 6000000)
                 ' The planet variable names are reused here as scratch values for the moon
