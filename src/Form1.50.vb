@@ -123,6 +123,8 @@ Partial Public Class Form1
             ' The running total lives in the label as grouped text and is read back with CDbl in
             ' the same culture on each pass.
             lblPuGesFor.Text = (CDbl(lblPuGesFor.Text) + CDbl(m_lblPForsch(i).Text)).ToString("###,###,###")
+            ' A zero sum formats as "", which the next CDbl could not read, so "0" is written back.
+            If lblPuGesFor.Text = "" Then lblPuGesFor.Text = 0
         Next
 
         lblPuGesPlan.Text = 0
@@ -130,6 +132,7 @@ Partial Public Class Form1
         For i = 0 To m_lblPPunkte.Length - 1
             If m_lblPPunkte(i).Text = 0 Then i = i + 1
             lblPuGesPlan.Text = (CDbl(lblPuGesPlan.Text) + CDbl(m_lblPPunkte(i).Text)).ToString("###,###,###")
+            If lblPuGesPlan.Text = "" Then lblPuGesPlan.Text = 0
         Next
 
         lblPuGesFlo.Text = 0
@@ -137,6 +140,7 @@ Partial Public Class Form1
         For i = 0 To m_lblPFlotte.Length - 1
             If m_lblPFlotte(i).Text = 0 Then i = i + 1
             lblPuGesFlo.Text = (CDbl(lblPuGesFlo.Text) + CDbl(m_lblPFlotte(i).Text)).ToString("###,###,###")
+            If lblPuGesFlo.Text = "" Then lblPuGesFlo.Text = 0
         Next
 
         lblPuGes.Text = (CDbl(lblPuGesFor.Text) + CDbl(lblPuGesPlan.Text) + CDbl(lblPuGesFlo.Text)).ToString("###,###,###")
