@@ -1,8 +1,3 @@
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Runtime.InteropServices
-Imports System.Threading
-
 ' Every test drives its own Form1 on one thread; WinForms under Mono does not share forms
 ' between test threads.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
