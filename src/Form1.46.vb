@@ -345,6 +345,26 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Label44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label44.Click
+        GroupBox12.BringToFront()
+    End Sub
+
+    Private Sub Label47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label47.Click
+        GroupBox16.BringToFront()
+    End Sub
+
+    Private Sub Label76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label76.Click
+        GroupBox44.BringToFront()
+    End Sub
+
+    Private Sub Label143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label143.Click
+        GroupBox45.BringToFront()
+    End Sub
+
+    Private Sub Label137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label137.Click
+        GroupBox63.BringToFront()
+    End Sub
+
 #End Region
 
     Private Sub cmdFBerech_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFBerech.Click

@@ -292,6 +292,11 @@ Public Class JobTests
                 Assert.Equal(anzahl + 1, tc.TabPages.Count)
                 Assert.Same(Teil(f, eintrag(1)), tc.SelectedTab)
             Next
+            ' The page links of Allgemein raise Click as a mouse click does; the page in front is child 0.
+            For Each seite As String() In {({"Label44", "GroupBox12"}), ({"Label47", "GroupBox16"}), ({"Label137", "GroupBox63"})}
+                GetType(Label).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Teil(f, seite(0)), {EventArgs.Empty})
+                Assert.Same(Teil(f, seite(1)), Teil(f, "Allgemein").Controls(0))
+            Next
         End Using
     End Sub
 
