@@ -32,9 +32,9 @@ Partial Public Class Form1
         lblKRentab.BackColor = Color.Transparent
         lblRentab.BackColor = Color.Transparent
 
-        ' The text is converted to a number for this comparison, so the box is expected to hold
-        ' numeric text. A zero is raised to 1 so a research level starts at 1.
-        If txtForschung.Text = 0 Then txtForschung.Text = 1
+        ' The text is converted to a number for this comparison; empty or non-numeric text counts
+        ' as zero. A zero is raised to 1 so a research level starts at 1.
+        If Val(txtForschung.Text) = 0 Then txtForschung.Text = 1
 
         ' Clearing first ensures the list holds only this category's items.
         lstAuswahl.Items.Clear()
@@ -74,7 +74,7 @@ Partial Public Class Form1
         lblRentab.BackColor = Color.Transparent
 
         ' A ship count of 0 is raised to 1 so a count always starts at 1.
-        If txtRaumsch.Text = 0 Then txtRaumsch.Text = 1
+        If Val(txtRaumsch.Text) = 0 Then txtRaumsch.Text = 1
 
         lstAuswahl.Items.Clear()
         lstAuswahl.Items.Add("Kleiner Transporter")
@@ -143,12 +143,14 @@ Partial Public Class Form1
 
         ' Selecting moon resets every input: level to 1 and all other fields to 0, including those
         ' another category had raised to 1.
-        txtStufe.Text = 1
-        txtRobot.Text = 0
-        txtRaumsch.Text = 0
-        txtNani.Text = 0
-        txtForschung.Text = 0
-        txtMaxtemp.Text = 0
+        If ratMond.Checked Then
+            txtStufe.Text = 1
+            txtRobot.Text = 0
+            txtRaumsch.Text = 0
+            txtNani.Text = 0
+            txtForschung.Text = 0
+            txtMaxtemp.Text = 0
+        End If
 
         lstAuswahl.Items.Clear()
 
