@@ -31,10 +31,11 @@ Partial Public Class Form1
         If radGebäude.Checked = True Then
             lblPlusen.Text = "+Energiebed:"
             lblKProdl.Text = "Produktion:"
-            ' Both labels start at 0, so a building that writes only one of them does not show the
-            ' other from an earlier item.
+            ' These labels start at 0, so a building that writes only some of them does not show
+            ' the others from an earlier item.
             lblKProd.Text = 0
             lblKEnbed.Text = 0
+            lblKRentab.Text = 0
         End If
 
         ' Choosing the separator row zeroes the costs and the time so they do not show the
