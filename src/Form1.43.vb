@@ -103,8 +103,12 @@ Partial Public Class Form1
     End Sub
     Private Sub cmdCstart_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCstart.Click
         ' Adds up the total seconds. 1 h, 2 min and 3 s give 3600 + 120 + 3 = 3723.
-        Dim strZeitsekunden As Double = CDbl(txtCh.Text) * 3600 + CDbl(txtCmin.Text) * 60 + CDbl(txtCsec.Text)
-        Dim strZeit As String = CStr(strZeitsekunden)
+        Dim strZeitsekunden As Double = 0
+        Dim strZeit As String = ""
+        If IsNumeric(txtCh.Text) AndAlso IsNumeric(txtCmin.Text) AndAlso IsNumeric(txtCsec.Text) Then
+            strZeitsekunden = CDbl(txtCh.Text) * 3600 + CDbl(txtCmin.Text) * 60 + CDbl(txtCsec.Text)
+            strZeit = CStr(strZeitsekunden)
+        End If
         If IsNumeric(strZeit) Then
             Timer1.Enabled = True
             ' CInt rounds fractional seconds to a whole number. Totals above the Integer range
@@ -181,8 +185,12 @@ Partial Public Class Form1
         If txtCmin2.Text = "" Then txtCmin2.Text = 0
     End Sub
     Private Sub cmdCstart2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCstart2.Click
-        Dim strZeitsekunden As Double = CDbl(txtCh2.Text) * 3600 + CDbl(txtCmin2.Text) * 60 + CDbl(txtCsec2.Text)
-        Dim strZeit As String = CStr(strZeitsekunden)
+        Dim strZeitsekunden As Double = 0
+        Dim strZeit As String = ""
+        If IsNumeric(txtCh2.Text) AndAlso IsNumeric(txtCmin2.Text) AndAlso IsNumeric(txtCsec2.Text) Then
+            strZeitsekunden = CDbl(txtCh2.Text) * 3600 + CDbl(txtCmin2.Text) * 60 + CDbl(txtCsec2.Text)
+            strZeit = CStr(strZeitsekunden)
+        End If
         If IsNumeric(strZeit) Then
             Timer2.Enabled = True
             lngAmtTime2 = CInt(strZeit)
@@ -388,8 +396,8 @@ Partial Public Class Form1
 
     End Sub
     Private Sub cmdFBerechnen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdFBerechnen.Click
-        ' A failed conversion, such as non-numeric text in a ship field, does not stop the
-        ' handler. The failing statement is skipped and execution goes on with the next one.
+        ' A failed conversion does not stop the handler. The failing statement is skipped and
+        ' execution goes on with the next one.
         On Error Resume Next
         If txtFHyper.Text = "" Then
             StatusBarProzess.Text = "FEHLER: Bitte Stufe des Hyperraumantriebes eintragen!"
@@ -403,36 +411,52 @@ Partial Public Class Form1
             StatusBarProzess.Text = "FEHLER: Bitte Stufe des Impulstriebwerkes eintragen!"
             Exit Sub
         End If
+        For Each strFeld As String In New String() {txtFHyper.Text, txtFVerb.Text, txtFImp.Text, txtFRip.Text, txtFRec.Text, txtFKolo.Text, txtFBomber.Text, txtFklTrans.Text, txtFZerst.Text, txtFgrTrans.Text, txtFshwJgr.Text, txtFSchlachter.Text, txtFleiJgr.Text, txtFKreuzer.Text, txtFSpio.Text}
+            If Not IsNumeric(strFeld) Then
+                StatusBarProzess.Text = "FEHLER: Bitte nur Zahlen bei Antrieben und Schiffen eintragen!"
+                Exit Sub
+            End If
+        Next
 
         Dim ECos As Object = 0
         Dim Fgeschw
-        ' Only the first type with a count above zero sets the speed. The order follows rising
-        ' base speed (100, 2000, 2500 ... 15000, 100000000), so the slowest type present by base
-        ' speed wins. If no ship count is above zero, no branch runs.
+        ' Every type with a count above zero is checked, and the lowest actual speed among them
+        ' sets the fleet speed. If no ship count is above zero, Fgeschw stays empty.
         If CDbl(txtFRip.Text) > 0 Then
-            Fgeschw = 100 + 30 * (CDbl(txtFHyper.Text))
-        ElseIf CDbl(txtFRec.Text) > 0 Then
-            Fgeschw = 2000 + 200 * (CDbl(txtFVerb.Text))
-        ElseIf CDbl(txtFKolo.Text) > 0 Then
-            Fgeschw = 2500 + 500 * (CDbl(txtFImp.Text))
-        ElseIf CDbl(txtFBomber.Text) > 0 Then
-            Fgeschw = 4000 + 800 * (CDbl(txtFImp.Text))
-        ElseIf CDbl(txtFklTrans.Text) > 0 Then
-            Fgeschw = 5000 + 500 * (CDbl(txtFVerb.Text))
-        ElseIf CDbl(txtFZerst.Text) > 0 Then
-            Fgeschw = 5000 + 1500 * (CDbl(txtFHyper.Text))
-        ElseIf CDbl(txtFgrTrans.Text) > 0 Then
-            Fgeschw = 7500 + 750 * (CDbl(txtFVerb.Text))
-        ElseIf CDbl(txtFshwJgr.Text) > 0 Then
-            Fgeschw = 10000 + 2000 * (CDbl(txtFImp.Text))
-        ElseIf CDbl(txtFSchlachter.Text) > 0 Then
-            Fgeschw = 10000 + 3000 * (CDbl(txtFHyper.Text))
-        ElseIf CDbl(txtFleiJgr.Text) > 0 Then
-            Fgeschw = 12500 + 1250 * (CDbl(txtFVerb.Text))
-        ElseIf CDbl(txtFKreuzer.Text) > 0 Then
-            Fgeschw = 15000 + 3000 * (CDbl(txtFImp.Text))
-        ElseIf CDbl(txtFSpio.Text) > 0 Then
-            Fgeschw = 100000000 + 10000000 * (CDbl(txtFVerb.Text))
+            Fgeschw = FLangsamer(Fgeschw, 100 + 30 * (CDbl(txtFHyper.Text)))
+        End If
+        If CDbl(txtFRec.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 2000 + 200 * (CDbl(txtFVerb.Text)))
+        End If
+        If CDbl(txtFKolo.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 2500 + 500 * (CDbl(txtFImp.Text)))
+        End If
+        If CDbl(txtFBomber.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 4000 + 800 * (CDbl(txtFImp.Text)))
+        End If
+        If CDbl(txtFklTrans.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 5000 + 500 * (CDbl(txtFVerb.Text)))
+        End If
+        If CDbl(txtFZerst.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 5000 + 1500 * (CDbl(txtFHyper.Text)))
+        End If
+        If CDbl(txtFgrTrans.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 7500 + 750 * (CDbl(txtFVerb.Text)))
+        End If
+        If CDbl(txtFshwJgr.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 10000 + 2000 * (CDbl(txtFImp.Text)))
+        End If
+        If CDbl(txtFSchlachter.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 10000 + 3000 * (CDbl(txtFHyper.Text)))
+        End If
+        If CDbl(txtFleiJgr.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 12500 + 1250 * (CDbl(txtFVerb.Text)))
+        End If
+        If CDbl(txtFKreuzer.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 15000 + 3000 * (CDbl(txtFImp.Text)))
+        End If
+        If CDbl(txtFSpio.Text) > 0 Then
+            Fgeschw = FLangsamer(Fgeschw, 100000000 + 10000000 * (CDbl(txtFVerb.Text)))
         End If
         Me.lblFgeschw.Text = Fgeschw
 
@@ -499,5 +523,10 @@ Partial Public Class Form1
         End If
 
     End Sub
+
+    Private Function FLangsamer(ByVal bisher As Object, ByVal geschw As Double) As Object
+        If bisher Is Nothing OrElse geschw < CDbl(bisher) Then Return geschw
+        Return bisher
+    End Function
 
 End Class
