@@ -32,6 +32,14 @@ Partial Public Class Form1
         Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
         Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
         Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnismin >= 60 Then
+            Ergebnismin = 0
+            Ergebnish = Ergebnish + 1
+        End If
+        If Ergebnish >= 60 Then
+            Ergebnish = 0
+            Ergebnisd = Ergebnisd + 1
+        End If
         lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
     End Sub
     ''' <summary>
@@ -76,6 +84,14 @@ Partial Public Class Form1
         Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
         Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
         Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnismin >= 60 Then
+            Ergebnismin = 0
+            Ergebnish = Ergebnish + 1
+        End If
+        If Ergebnish >= 60 Then
+            Ergebnish = 0
+            Ergebnisd = Ergebnisd + 1
+        End If
         lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
     End Sub
     Private Sub netfgala()
@@ -117,6 +133,14 @@ Partial Public Class Form1
         Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
         Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
         Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnismin >= 60 Then
+            Ergebnismin = 0
+            Ergebnish = Ergebnish + 1
+        End If
+        If Ergebnish >= 60 Then
+            Ergebnish = 0
+            Ergebnisd = Ergebnisd + 1
+        End If
         lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
     End Sub
 
@@ -158,6 +182,14 @@ Partial Public Class Form1
         Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
         Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
         Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnismin >= 60 Then
+            Ergebnismin = 0
+            Ergebnish = Ergebnish + 1
+        End If
+        If Ergebnish >= 60 Then
+            Ergebnish = 0
+            Ergebnisd = Ergebnisd + 1
+        End If
         lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
     End Sub
     ''' <summary>
@@ -191,10 +223,10 @@ Partial Public Class Form1
         Ergebnis = Roundn(lblFZeit.Text, 0)
         einfzeit = txtFh.Text * 3600 + txtFmin.Text * 60 + txtFsec.Text
         bfzeit = einfzeit - Ergebnis
-        ' Subtracting the flight seconds from the entered time can go below zero, so one day
-        ' (86400 s) is added. Example: entered 00:10:00 = 600 s, flight 3519 s gives -2919, then
+        ' Subtracting the flight seconds from the entered time can go below zero, so whole days
+        ' (86400 s each) are added. Example: entered 00:10:00 = 600 s, flight 3519 s gives -2919, then
         ' 83481 s, shown as 23:11:21.
-        If bfzeit < 0 Then bfzeit = 86400 - (bfzeit * -1)
+        If bfzeit < 0 Then bfzeit = ((bfzeit Mod 86400) + 86400) Mod 86400
 
 
         h = Floor(Floor(bfzeit / 60, 0) / 60, 0)
