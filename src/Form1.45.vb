@@ -108,9 +108,6 @@ Partial Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' Recalculates and reports "loaded" even when the dialog is cancelled.
-    ''' </summary>
     Private Sub Laden()
         Dim myStream As System.IO.Stream
         Dim openFileDialog1 As New System.Windows.Forms.OpenFileDialog()
@@ -130,8 +127,19 @@ Partial Public Class Form1
                 If File.Exists(filename) = False Then
                     Exit Sub
                 End If
-                DatenLaden(filename)
-                myStream.Close()
+                Try
+                    DatenLaden(filename)
+                Catch ex As Exception
+                    StatusBarProzess.Text = "Fehler beim Laden: " & ex.Message
+                    Exit Sub
+                Finally
+                    myStream.Close()
+                End Try
+            Else
+                ' Recalculates even when the dialog is cancelled.
+                PreCalc()
+                StatusBarProzess.Text = "Laden abgebrochen..."
+                Exit Sub
             End If
         End With
 
@@ -149,6 +157,7 @@ Partial Public Class Form1
         Dim I As Integer
 
         Dim objReader As New StreamReader(filename)
+        Try
         StatusBarProzess.Text = "Laden der Daten..."
 
         For I = ct To m_LblPlan.Length - 1
@@ -391,7 +400,9 @@ Partial Public Class Form1
             m_txtMSpio(I).Text = objReader.ReadLine()
         Next
 
-        objReader.Close()
+        Finally
+            objReader.Close()
+        End Try
     End Sub
 
     Private Sub mitSpeichernunter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mitSpeichernunter.Click
@@ -410,11 +421,14 @@ Partial Public Class Form1
                 filename = SaveFileDialog1.FileName
                 lblfileopen.Text = SaveFileDialog1.FileName
                 DatenSpeichern(filename)
+                PreCalc()
+                StatusBarProzess.Text = "Daten gespeichert..."
+            Else
+                ' Recalculates even when the dialog is cancelled.
+                PreCalc()
+                StatusBarProzess.Text = "Speichern abgebrochen..."
             End If
         End With
-        ' Runs and reports "saved" even when the dialog is cancelled.
-        PreCalc()
-        StatusBarProzess.Text = "Daten gespeichert..."
     End Sub
 
     Private Sub mitSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mitSpeichern.Click
