@@ -375,6 +375,11 @@ Partial Public Class Form1
 
 #Region "Forschungsfunktion"
 
+    Private Function StufeErreicht(ByVal stufe As String, ByVal schwelle As Double) As Boolean
+        Dim wert As Double
+        Return Double.TryParse(stufe, wert) AndAlso wert >= schwelle
+    End Function
+
     ''' <summary>
     ''' Computes resource costs as base × 2^level for each research row and sets the Ja/Nein rating
     ''' for some rows. Level text is converted to a number implicitly, so input is parsed with the
@@ -414,7 +419,7 @@ Partial Public Class Form1
 
         ' Levels at or above the threshold show a red "Nein", and lower levels show a green "Ja".
         ' The threshold is different for each row (8, 7, 10, 5, 7, 9, 1).
-        If txtFStufe6.Text >= 8 Then
+        If StufeErreicht(txtFStufe6.Text, 8) Then
             lblFSinn6.Text = "Nein"
             lblFSinn6.ForeColor = Color.Red
         Else
@@ -426,7 +431,7 @@ Partial Public Class Form1
         lblFKrist6.Text = Floor(800 * 2 ^ txtFStufe6.Text, 0).ToString("###,###,###")
         lblFDeut6.Text = Floor(400 * 2 ^ txtFStufe6.Text, 0).ToString("###,###,###")
 
-        If txtFStufe7.Text >= 7 Then
+        If StufeErreicht(txtFStufe7.Text, 7) Then
             lblFSinn7.Text = "Nein"
             lblFSinn7.ForeColor = Color.Red
         Else
@@ -450,7 +455,7 @@ Partial Public Class Form1
         lblFKrist10.Text = Floor(20000 * 2 ^ txtFStufe10.Text, 0).ToString("###,###,###")
         lblFDeut10.Text = Floor(6000 * 2 ^ txtFStufe10.Text, 0).ToString("###,###,###")
 
-        If txtFStufe11.Text >= 10 Then
+        If StufeErreicht(txtFStufe11.Text, 10) Then
             lblFSinn11.Text = "Nein"
             lblFSinn11.ForeColor = Color.Red
         Else
@@ -462,7 +467,7 @@ Partial Public Class Form1
         lblFKrist11.Text = Floor(100 * 2 ^ txtFStufe11.Text, 0).ToString("###,###,###")
         lblFDeut11.Text = ""
 
-        If txtFStufe12.Text >= 5 Then
+        If StufeErreicht(txtFStufe12.Text, 5) Then
             lblFSinn12.Text = "Nein"
             lblFSinn12.ForeColor = Color.Red
         Else
@@ -474,7 +479,7 @@ Partial Public Class Form1
         lblFKrist12.Text = Floor(300 * 2 ^ txtFStufe12.Text, 0).ToString("###,###,###")
         lblFDeut12.Text = Floor(100 * 2 ^ txtFStufe12.Text, 0).ToString("###,###,###")
 
-        If txtFStufe13.Text >= 7 Then
+        If StufeErreicht(txtFStufe13.Text, 7) Then
             lblFSinn13.Text = "Nein"
             lblFSinn13.ForeColor = Color.Red
         Else
@@ -486,7 +491,7 @@ Partial Public Class Form1
         lblFKrist13.Text = Floor(4000 * 2 ^ txtFStufe13.Text, 0).ToString("###,###,###")
         lblFDeut13.Text = Floor(1000 * 2 ^ txtFStufe13.Text, 0).ToString("###,###,###")
 
-        If txtFStufe14.Text >= 9 Then
+        If StufeErreicht(txtFStufe14.Text, 9) Then
             lblFSinn14.Text = "Nein"
             lblFSinn14.ForeColor = Color.Red
         Else
@@ -501,7 +506,7 @@ Partial Public Class Form1
         lblFDeut14.Text = Floor(160000 * 2 ^ txtFStufe14.Text, 0).ToString("###,###,###")
 
         ' With a threshold of 1, every level from 1 upward is rated "Nein".
-        If txtFStufe15.Text >= 1 Then
+        If StufeErreicht(txtFStufe15.Text, 1) Then
             lblFSinn15.Text = "Nein"
             lblFSinn15.ForeColor = Color.Red
         Else
