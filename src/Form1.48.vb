@@ -29,7 +29,7 @@ Partial Public Class Form1
 				Gs = CInt(CDbl(m_lblESol(i).Text) + CDbl(m_lblEFus(i).Text) + CDbl(m_lblESoSa(i).Text))
 				lblGGesEn.Text = Gs.ToString("###,###,###")
 				' The shortfall is measured against a fixed target of 300,000 energy.
-				lblGBenEn.Text = (300000 - Gs).ToString("###,###,###")
+				lblGBenEn.Text = Math.Max(300000 - Gs, 0).ToString("###,###,##0")
 				' Energy per satellite is floor(temperature / 4 + 20), capped at 50. Example: 100
 				' gives 45, 160 gives 60, which is capped to 50.
 				BKs = CInt(Floor(CDbl(m_TextPTemp(i).Text) / 4 + 20, 0))
@@ -39,25 +39,26 @@ Partial Public Class Form1
 				Else
 					KSs = BKs
 				End If
+				If KSs <= 0 Then Exit For
 
 				' Satellites needed is the shortfall divided by energy per satellite, rounded up.
 				' Example: 100,000 / 45 = 2222.2, so 2223.
-				lblGBenSoSa.Text = Ceil(CDbl(lblGBenEn.Text) / KSs, 0).ToString("###,###,###")
+				lblGBenSoSa.Text = Ceil(CDbl(lblGBenEn.Text) / KSs, 0).ToString("###,###,##0")
 
 				If ckbGEinbez.Checked = True Then
-					lblGKKrist.Text = (CDbl(lblGBenSoSa.Text) * 2000 - CDbl(txtGKrist.Text)).ToString("###,###,###")
+					lblGKKrist.Text = Math.Max(CDbl(lblGBenSoSa.Text) * 2000 - CDbl(txtGKrist.Text), 0).ToString("###,###,###")
 					' This format turns zero into an empty string, so it is set back to "0"
 					' because the checks below parse it with CDbl.
 					If lblGKKrist.Text = "" Then
 						lblGKKrist.Text = CStr(0)
 					End If
-					lblGKDeut.Text = (CDbl(lblGBenSoSa.Text) * 500 - CDbl(txtGDeut.Text)).ToString("###,###,###")
+					lblGKDeut.Text = Math.Max(CDbl(lblGBenSoSa.Text) * 500 - CDbl(txtGDeut.Text), 0).ToString("###,###,###")
 					If lblGKDeut.Text = "" Then
 						lblGKDeut.Text = CStr(0)
 					End If
 				ElseIf ckbGEinbez.Checked = False Then
-					lblGKKrist.Text = (CDbl(lblGBenSoSa.Text) * 2000).ToString("###,###,###")
-					lblGKDeut.Text = (CDbl(lblGBenSoSa.Text) * 500).ToString("###,###,###")
+					lblGKKrist.Text = (CDbl(lblGBenSoSa.Text) * 2000).ToString("###,###,##0")
+					lblGKDeut.Text = (CDbl(lblGBenSoSa.Text) * 500).ToString("###,###,##0")
 				End If
 
 				' Hourly crystal output at mine level L is 20 * L * 1.1^L + 10. Example: level 10
@@ -96,22 +97,26 @@ Partial Public Class Form1
 					' Deuterium output is 10 * L * 1.1^L * (1.28 - 0.002 * temperature), so hotter
 					' planets produce less.
 					DinZ = Floor(10 * CDbl(m_TextPDeut(i).Text) * (1.1 ^ CDbl(m_TextPDeut(i).Text)) * (-0.002 * CDbl(m_TextPTemp(i).Text) + 1.28), 0)
-					ZT = CDbl(lblGKDeut.Text) / DinZ
-					Tag = Floor(ZT / 24, 0)
-					Stunde = Floor(ZT - Tag * 24, 0)
-					min = Floor((ZT - Tag * 24 - Stunde) * 60, 0)
-					Sek = Floor(((ZT - Tag * 24 - Stunde) * 60 - min) * 60, 0)
-					lblGZeitDeutP.Text = CStr(Tag & "T " & Stunde & ":" & min & ":" & Sek)
+					If DinZ > 0 Then
+						ZT = CDbl(lblGKDeut.Text) / DinZ
+						Tag = Floor(ZT / 24, 0)
+						Stunde = Floor(ZT - Tag * 24, 0)
+						min = Floor((ZT - Tag * 24 - Stunde) * 60, 0)
+						Sek = Floor(((ZT - Tag * 24 - Stunde) * 60 - min) * 60, 0)
+						lblGZeitDeutP.Text = CStr(Tag & "T " & Stunde & ":" & min & ":" & Sek)
+					End If
 
 					For N = FeldT To m_TextPlan.Length - 1
 						KostDT = KostDT + Floor(10 * CDbl(m_TextPDeut(N).Text) * (1.1 ^ CDbl(m_TextPDeut(N).Text)) * (-0.002 * CDbl(m_TextPTemp(N).Text) + 1.28), 0)
 					Next N
-					ZT = CDbl(lblGKDeut.Text) / KostDT
-					Tag = Floor(ZT / 24, 0)
-					Stunde = Floor(ZT - Tag * 24, 0)
-					min = Floor((ZT - Tag * 24 - Stunde) * 60, 0)
-					Sek = Floor(((ZT - Tag * 24 - Stunde) * 60 - min) * 60, 0)
-					lblGZeitDeutS.Text = CStr(Tag & "T " & Stunde & ":" & min & ":" & Sek)
+					If KostDT > 0 Then
+						ZT = CDbl(lblGKDeut.Text) / KostDT
+						Tag = Floor(ZT / 24, 0)
+						Stunde = Floor(ZT - Tag * 24, 0)
+						min = Floor((ZT - Tag * 24 - Stunde) * 60, 0)
+						Sek = Floor(((ZT - Tag * 24 - Stunde) * 60 - min) * 60, 0)
+						lblGZeitDeutS.Text = CStr(Tag & "T " & Stunde & ":" & min & ":" & Sek)
+					End If
 				End If
 
 				' Build hours are satellites * 0.4 * 2 / (m_TextPRa + 1) * 0.5^txtGNani. Example:
