@@ -241,6 +241,7 @@ Partial Public Class Form1
                 temp = temp + 1
             End If
         Next
+        If temp = 0 Then temp = 1
         lblMSRobo.Text = Roundn(CDbl(lblMSRobo.Text) / temp, 0)
         lblMSRaums.Text = Roundn(CDbl(lblMSRaums.Text) / temp, 0)
         lblMSMetsp.Text = Roundn(CDbl(lblMSMetsp.Text) / temp, 0)
