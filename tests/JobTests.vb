@@ -169,6 +169,14 @@ Public Class JobTests
             Klick(f, "cmdFBerechnen")
             Assert.Equal({"7500", "100", "2"}, {Text(f, "lblFgeschw"), Text(f, "txtFbasis"), Text(f, "lblFentf")})
             Assert.Equal({"01:07:52", "13", "00:52:08"}, {Text(f, "lblFDauer"), Text(f, "lblFTreibst"), Text(f, "lblFZeits")})
+            ' The slowest ship sets the speed: colony ships at impulse 0 fly 2500, recyclers at combustion 10 fly 4000.
+            Setze(f, "txtFklTrans", "0", "txtFRec", "1", "txtFKolo", "1", "txtFVerb", "10", "txtFImp", "0")
+            Klick(f, "cmdFBerechnen")
+            Assert.Equal("2500", Text(f, "lblFgeschw"))
+            ' A flight of more than two days leaves on the day before the last.
+            Setze(f, "txtFRec", "0", "txtFKolo", "0", "txtFklTrans", "10", "txtFVerb", "5", "txtGalae", "2", "cmbFproz", "10")
+            Klick(f, "cmdFBerechnen")
+            Assert.Equal({"50:12:29", "23:47:31"}, {Text(f, "lblFDauer"), Text(f, "lblFZeits")})
             Klick(f, "cmdFClr")
             Assert.Equal({"0", "0"}, {Text(f, "txtPlans"), Text(f, "txtFklTrans")})
         End Using
@@ -208,6 +216,8 @@ Public Class JobTests
             Assert.Equal({"21", "1.000"}, {Text(f, "lblPuFo1"), Text(f, "lblPu1")})
             Assert.Equal({"552", "52", "1.000", "1.604"}, {Text(f, "lblPuGesPlan"), Text(f, "lblPuGesFor"), Text(f, "lblPuGesFlo"), Text(f, "lblPuGes")})
             Assert.Equal({"1.604", "+ 50%", "250", "1"}, {Text(f, "lblUPunkteGes"), Text(f, "lblUAngriff"), Text(f, "lblGesFl1"), Text(f, "lblPSchnitt5")})
+            ' With no moon ticked, the moon averages are 0.
+            Assert.Equal("0", Text(f, "lblMSRobo"))
         End Using
     End Sub
 
@@ -230,7 +240,12 @@ Public Class JobTests
     <Fact>
     Public Sub CountDownTimer_beide_laufen_ab_und_spielen_ihren_Klang()
         Using f As Form1 = Starten()
-            Setze(f, "txtCsec", "1", "txtCsec2", "2")
+            ' Letters in a time box start no countdown.
+            Setze(f, "txtCh", "x", "txtCh2", "x")
+            Klick(f, "cmdCstart")
+            Klick(f, "cmdCstart2")
+            Assert.False(Teil(f, "Timer1").Enabled Or Teil(f, "Timer2").Enabled)
+            Setze(f, "txtCh", "0", "txtCh2", "0", "txtCsec", "1", "txtCsec2", "2")
             Teil(f, "chbCmsgbox").Checked = False
             Teil(f, "chbCmsgbox2").Checked = False
             Dim klang As String = Fehlerausgabe(
