@@ -13,7 +13,6 @@ Partial Public Class Form1
         Dim Ergebnis
         Dim Ergebnish
         Dim Ergebnismin
-        Dim Ergebnisd
         Dim Ergebnissec
         Ergebnis = lblFentf.Text
         ' The distance label has already been updated at this point, so it shows the new distance
@@ -29,18 +28,18 @@ Partial Public Class Form1
         lblFZeit.Text = (Ergebnis)
         ' These three values are printed in lblFDauer as "00:00:00" fields, built from the raw
         ' seconds.
-        Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
-        Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
+        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
+        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnissec >= 60 Then
+            Ergebnissec = 0
+            Ergebnismin = Ergebnismin + 1
+        End If
         If Ergebnismin >= 60 Then
             Ergebnismin = 0
             Ergebnish = Ergebnish + 1
         End If
-        If Ergebnish >= 60 Then
-            Ergebnish = 0
-            Ergebnisd = Ergebnisd + 1
-        End If
-        lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
+        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
     End Sub
     ''' <summary>
     ''' The planet distance is the absolute difference of the two planet numbers. CDbl fails on
@@ -71,7 +70,6 @@ Partial Public Class Form1
         Dim Ergebnis
         Dim Ergebnish
         Dim Ergebnismin
-        Dim Ergebnisd
         Dim Ergebnissec
         Ergebnis = lblFentf.Text
         If lblFgeschw.Text = "" Then
@@ -81,18 +79,18 @@ Partial Public Class Form1
         ' Same form as the planet case, but with 2700000 + 95000 per system of difference.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((2700000 + (Ergebnis * 95000)) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
-        Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
+        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
+        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnissec >= 60 Then
+            Ergebnissec = 0
+            Ergebnismin = Ergebnismin + 1
+        End If
         If Ergebnismin >= 60 Then
             Ergebnismin = 0
             Ergebnish = Ergebnish + 1
         End If
-        If Ergebnish >= 60 Then
-            Ergebnish = 0
-            Ergebnisd = Ergebnisd + 1
-        End If
-        lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
+        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
     End Sub
     Private Sub netfgala()
         Dim Ergebnis
@@ -119,7 +117,6 @@ Partial Public Class Form1
         Dim Ergebnis
         Dim Ergebnish
         Dim Ergebnismin
-        Dim Ergebnisd
         Dim Ergebnissec
         Ergebnis = lblFentf.Text
         If lblFgeschw.Text = "" Then
@@ -130,18 +127,18 @@ Partial Public Class Form1
         ' a fuel value of 1.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((Ergebnis * 20000000) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
-        Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
+        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
+        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnissec >= 60 Then
+            Ergebnissec = 0
+            Ergebnismin = Ergebnismin + 1
+        End If
         If Ergebnismin >= 60 Then
             Ergebnismin = 0
             Ergebnish = Ergebnish + 1
         End If
-        If Ergebnish >= 60 Then
-            Ergebnish = 0
-            Ergebnisd = Ergebnisd + 1
-        End If
-        lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
+        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
     End Sub
 
     Private Sub entfueberGalas()
@@ -168,7 +165,6 @@ Partial Public Class Form1
         Dim Ergebnis
         Dim Ergebnish
         Dim Ergebnismin
-        Dim Ergebnisd
         Dim Ergebnissec
         ' The moon trip ignores the coordinate fields, and the distance shown is always 1.
         lblFentf.Text = 1
@@ -179,18 +175,18 @@ Partial Public Class Form1
         ' The fixed 5005 stands where the other routes put their distance term.
         Ergebnis = (10 + ((35000 / cmbFproz.Text) * (((5005) / CDbl(lblFgeschw.Text)) ^ 0.5)))
         lblFZeit.Text = (Ergebnis)
-        Ergebnisd = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnish = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnisd) * 60, 0)
-        Ergebnismin = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
+        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
+        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
+        If Ergebnissec >= 60 Then
+            Ergebnissec = 0
+            Ergebnismin = Ergebnismin + 1
+        End If
         If Ergebnismin >= 60 Then
             Ergebnismin = 0
             Ergebnish = Ergebnish + 1
         End If
-        If Ergebnish >= 60 Then
-            Ergebnish = 0
-            Ergebnisd = Ergebnisd + 1
-        End If
-        lblFDauer.Text = Format(Ergebnisd, "00") + ":" + Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00")
+        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
     End Sub
     ''' <summary>
     ''' 0.000143 is about 5005 / 35000000, the same ratio the other fuel formulas use. Unlike them,
