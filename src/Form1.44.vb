@@ -11,9 +11,6 @@ Partial Public Class Form1
     Private Sub Sys()
         entfsys()
         Dim Ergebnis
-        Dim Ergebnish
-        Dim Ergebnismin
-        Dim Ergebnissec
         Ergebnis = lblFentf.Text
         ' The distance label has already been updated at this point, so it shows the new distance
         ' even when no fleet speed is set.
@@ -26,8 +23,16 @@ Partial Public Class Form1
         ' s. The percent is divided by, so it must be a number and not 0.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((1000000 + (Ergebnis * 5000)) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        ' These three values are printed in lblFDauer as "00:00:00" fields, built from the raw
-        ' seconds.
+        fdauerberech(Ergebnis)
+    End Sub
+    ''' <summary>
+    ''' Prints the flight seconds in lblFDauer as hh:mm:ss. Rounding the seconds can give 60, so it
+    ''' carries into the minutes, and a minute count of 60 carries into the hours.
+    ''' </summary>
+    Private Sub fdauerberech(ByVal Ergebnis As Double)
+        Dim Ergebnish
+        Dim Ergebnismin
+        Dim Ergebnissec
         Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
         Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
         Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
@@ -68,9 +73,6 @@ Partial Public Class Form1
     Private Sub Gala()
         netfgala()
         Dim Ergebnis
-        Dim Ergebnish
-        Dim Ergebnismin
-        Dim Ergebnissec
         Ergebnis = lblFentf.Text
         If lblFgeschw.Text = "" Then
             StatusBarProzess.Text = "ACHTUNG: Bitte Flotte eingeben!!"
@@ -79,18 +81,7 @@ Partial Public Class Form1
         ' Same form as the planet case, but with 2700000 + 95000 per system of difference.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((2700000 + (Ergebnis * 95000)) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
-        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
-        If Ergebnissec >= 60 Then
-            Ergebnissec = 0
-            Ergebnismin = Ergebnismin + 1
-        End If
-        If Ergebnismin >= 60 Then
-            Ergebnismin = 0
-            Ergebnish = Ergebnish + 1
-        End If
-        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
+        fdauerberech(Ergebnis)
     End Sub
     Private Sub netfgala()
         Dim Ergebnis
@@ -115,9 +106,6 @@ Partial Public Class Form1
     Private Sub ueberGalas()
         entfueberGalas()
         Dim Ergebnis
-        Dim Ergebnish
-        Dim Ergebnismin
-        Dim Ergebnissec
         Ergebnis = lblFentf.Text
         If lblFgeschw.Text = "" Then
             StatusBarProzess.Text = "ACHTUNG: Bitte Flotte eingeben!!"
@@ -127,18 +115,7 @@ Partial Public Class Form1
         ' a fuel value of 1.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((Ergebnis * 20000000) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
-        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
-        If Ergebnissec >= 60 Then
-            Ergebnissec = 0
-            Ergebnismin = Ergebnismin + 1
-        End If
-        If Ergebnismin >= 60 Then
-            Ergebnismin = 0
-            Ergebnish = Ergebnish + 1
-        End If
-        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
+        fdauerberech(Ergebnis)
     End Sub
 
     Private Sub entfueberGalas()
@@ -163,9 +140,6 @@ Partial Public Class Form1
 
     Private Sub MondTF()
         Dim Ergebnis
-        Dim Ergebnish
-        Dim Ergebnismin
-        Dim Ergebnissec
         ' The moon trip ignores the coordinate fields, and the distance shown is always 1.
         lblFentf.Text = 1
         If lblFgeschw.Text = "" Then
@@ -175,18 +149,7 @@ Partial Public Class Form1
         ' The fixed 5005 stands where the other routes put their distance term.
         Ergebnis = (10 + ((35000 / cmbFproz.Text) * (((5005) / CDbl(lblFgeschw.Text)) ^ 0.5)))
         lblFZeit.Text = (Ergebnis)
-        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
-        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
-        If Ergebnissec >= 60 Then
-            Ergebnissec = 0
-            Ergebnismin = Ergebnismin + 1
-        End If
-        If Ergebnismin >= 60 Then
-            Ergebnismin = 0
-            Ergebnish = Ergebnish + 1
-        End If
-        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
+        fdauerberech(Ergebnis)
     End Sub
     ''' <summary>
     ''' 0.000143 is about 5005 / 35000000, the same ratio the other fuel formulas use. Unlike them,
