@@ -23,29 +23,29 @@ Partial Public Class Form1
         ' s. The percent is divided by, so it must be a number and not 0.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((1000000 + (Ergebnis * 5000)) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        fdauerberech(Ergebnis)
+        lblFDauer.Text = zeitformat(Ergebnis)
     End Sub
     ''' <summary>
-    ''' Prints the flight seconds in lblFDauer as hh:mm:ss. Rounding the seconds can give 60, so it
-    ''' carries into the minutes, and a minute count of 60 carries into the hours.
+    ''' Splits a second count into hh:mm:ss. Rounding the seconds can give 60, so it carries into
+    ''' the minutes, and a minute count of 60 carries into the hours.
     ''' </summary>
-    Private Sub fdauerberech(ByVal Ergebnis As Double)
-        Dim Ergebnish
-        Dim Ergebnismin
-        Dim Ergebnissec
-        Ergebnish = Floor((((Floor(((Ergebnis) / 60), 0) / 60))), 0)
-        Ergebnismin = Floor(((Floor(((Ergebnis) / 60), 0) / 60) - Ergebnish) * 60, 0)
-        Ergebnissec = Roundn(((((Ergebnis) / 60) - Floor((Ergebnis) / 60, 0)) * 60), 0)
-        If Ergebnissec >= 60 Then
-            Ergebnissec = 0
-            Ergebnismin = Ergebnismin + 1
+    Private Function zeitformat(ByVal sekunden As Double) As String
+        Dim sec As Double
+        Dim min As Double
+        Dim h As Double
+        h = Floor(Floor(sekunden / 60, 0) / 60, 0)
+        min = Floor((Floor(sekunden / 60, 0) / 60 - h) * 60, 0)
+        sec = Roundn((((sekunden) / 60) - Floor((sekunden) / 60, 0)) * 60, 0)
+        If sec >= 60 Then
+            sec = 0
+            min = min + 1
         End If
-        If Ergebnismin >= 60 Then
-            Ergebnismin = 0
-            Ergebnish = Ergebnish + 1
+        If min >= 60 Then
+            min = 0
+            h = h + 1
         End If
-        lblFDauer.Text = Format(Ergebnish, "00") + ":" + Format(Ergebnismin, "00") + ":" + Format(Ergebnissec, "00")
-    End Sub
+        Return Format(h, "00") + ":" + Format(min, "00") + ":" + Format(sec, "00")
+    End Function
     ''' <summary>
     ''' The planet distance is the absolute difference of the two planet numbers. CDbl fails on
     ''' empty text, which is why the empty-field handlers put 0 back.
@@ -81,7 +81,7 @@ Partial Public Class Form1
         ' Same form as the planet case, but with 2700000 + 95000 per system of difference.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((2700000 + (Ergebnis * 95000)) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        fdauerberech(Ergebnis)
+        lblFDauer.Text = zeitformat(Ergebnis)
     End Sub
     Private Sub netfgala()
         Dim Ergebnis
@@ -115,7 +115,7 @@ Partial Public Class Form1
         ' a fuel value of 1.
         Ergebnis = (10 + (((35000 / cmbFproz.Text) * (((Ergebnis * 20000000) / CDbl(lblFgeschw.Text)) ^ 0.5))))
         lblFZeit.Text = (Ergebnis)
-        fdauerberech(Ergebnis)
+        lblFDauer.Text = zeitformat(Ergebnis)
     End Sub
 
     Private Sub entfueberGalas()
@@ -149,7 +149,7 @@ Partial Public Class Form1
         ' The fixed 5005 stands where the other routes put their distance term.
         Ergebnis = (10 + ((35000 / cmbFproz.Text) * (((5005) / CDbl(lblFgeschw.Text)) ^ 0.5)))
         lblFZeit.Text = (Ergebnis)
-        fdauerberech(Ergebnis)
+        lblFDauer.Text = zeitformat(Ergebnis)
     End Sub
     ''' <summary>
     ''' 0.000143 is about 5005 / 35000000, the same ratio the other fuel formulas use. Unlike them,
@@ -171,9 +171,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub fzeitberech()
         Dim gesamt As Double
-        Dim sec As Double
-        Dim min As Double
-        Dim h As Double
         Dim Ergebnis As Double
         Dim Ergebnis2 As Double
         Dim fzeit As Double
@@ -188,21 +185,7 @@ Partial Public Class Form1
         If bfzeit < 0 Then bfzeit = ((bfzeit Mod 86400) + 86400) Mod 86400
 
 
-        h = Floor(Floor(bfzeit / 60, 0) / 60, 0)
-        min = Floor((Floor(bfzeit / 60, 0) / 60 - h) * 60, 0)
-        sec = Roundn((((bfzeit) / 60) - Floor((bfzeit) / 60, 0)) * 60, 0)
-        ' Rounding the seconds can give 60, so it carries into the minutes, and a minute count of
-        ' 60 carries into the hours.
-        If sec >= 60 Then
-            sec = 0
-            min = min + 1
-        End If
-        If min >= 60 Then
-            min = 0
-            h = h + 1
-        End If
-        If h < 0 Then h = h * -1
-        lblFZeits.Text = Format(h, "00") + ":" + Format(min, "00") + ":" + Format(sec, "00")
+        lblFZeits.Text = zeitformat(bfzeit)
     End Sub
     ''' <summary>
     ''' An emptied field is set back to 0 so the later CDbl and arithmetic calls do not fail.
