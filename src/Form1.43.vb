@@ -101,14 +101,16 @@ Partial Public Class Form1
     Private Sub txtCmin_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCmin.TextChanged
         If txtCmin.Text = "" Then txtCmin.Text = 0
     End Sub
+    ''' <summary>
+    ''' The total seconds as text, or "" when a box holds no number.
+    ''' </summary>
+    Private Function Zeitsekunden(ByVal h As String, ByVal min As String, ByVal sec As String) As String
+        If IsNumeric(h) AndAlso IsNumeric(min) AndAlso IsNumeric(sec) Then Return CStr(CDbl(h) * 3600 + CDbl(min) * 60 + CDbl(sec))
+        Return ""
+    End Function
     Private Sub cmdCstart_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCstart.Click
         ' Adds up the total seconds. 1 h, 2 min and 3 s give 3600 + 120 + 3 = 3723.
-        Dim strZeitsekunden As Double = 0
-        Dim strZeit As String = ""
-        If IsNumeric(txtCh.Text) AndAlso IsNumeric(txtCmin.Text) AndAlso IsNumeric(txtCsec.Text) Then
-            strZeitsekunden = CDbl(txtCh.Text) * 3600 + CDbl(txtCmin.Text) * 60 + CDbl(txtCsec.Text)
-            strZeit = CStr(strZeitsekunden)
-        End If
+        Dim strZeit As String = Zeitsekunden(txtCh.Text, txtCmin.Text, txtCsec.Text)
         If IsNumeric(strZeit) Then
             Timer1.Enabled = True
             ' CInt rounds fractional seconds to a whole number. Totals above the Integer range
@@ -185,12 +187,7 @@ Partial Public Class Form1
         If txtCmin2.Text = "" Then txtCmin2.Text = 0
     End Sub
     Private Sub cmdCstart2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCstart2.Click
-        Dim strZeitsekunden As Double = 0
-        Dim strZeit As String = ""
-        If IsNumeric(txtCh2.Text) AndAlso IsNumeric(txtCmin2.Text) AndAlso IsNumeric(txtCsec2.Text) Then
-            strZeitsekunden = CDbl(txtCh2.Text) * 3600 + CDbl(txtCmin2.Text) * 60 + CDbl(txtCsec2.Text)
-            strZeit = CStr(strZeitsekunden)
-        End If
+        Dim strZeit As String = Zeitsekunden(txtCh2.Text, txtCmin2.Text, txtCsec2.Text)
         If IsNumeric(strZeit) Then
             Timer2.Enabled = True
             lngAmtTime2 = CInt(strZeit)
