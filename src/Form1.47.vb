@@ -72,12 +72,19 @@ Partial Public Class Form1
         ' unformatted branch.
         For GesE = 0 To m_lblESoSa.Length - 1
             CheckBoxCheck = (Floor(CType(m_TextPTemp(GesE).Text, Double) / 4 + 20, 0))
+            ' Cleared first, so an empty satellite box shows 0 and not the value from before.
+            m_lblESoSa(GesE).Text = 0
             If CheckBoxCheck > 50 Then
                 m_lblESoSa(GesE).Text = (50 * CType(Me.m_TextPSSat(GesE).Text, Double)).ToString("###,###,###")
             Else
                 ' This branch writes the product without the thousands format, so small counts
                 ' never become an empty string.
                 m_lblESoSa(GesE).Text = (CheckBoxCheck * (CType(Me.m_TextPSSat(GesE).Text, Double)))
+            End If
+            ' No satellites above 120 degrees format to an empty string, which the balance could
+            ' not convert, so "0" is written.
+            If m_lblESoSa(GesE).Text = "" Then
+                m_lblESoSa(GesE).Text = 0
             End If
         Next
         ' The balance is the output of satellites, fusion and solar minus the use of the three

@@ -151,10 +151,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Fills the planet averages and the averages over moons that exist. There is no error handler,
-    ''' so a field that CDbl cannot read raises an exception to the caller.
+    ''' Fills the planet averages and the averages over moons that exist. A field that CDbl cannot
+    ''' read, such as an empty box, is skipped and so adds nothing to its sum.
     ''' </summary>
     Private Sub schnitt()
+        On Error Resume Next
 
         'PRit Durchschnitt füllen
         lblPSchnitt2.Text = 0

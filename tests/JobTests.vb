@@ -92,6 +92,12 @@ Public Class JobTests
             Assert.Equal({"259", "518", "259", "0"}, {Text(f, "lblEMet1"), Text(f, "lblEPSol1"), Text(f, "lblEEnges1"), Text(f, "lblEFehlSat1")})
             Assert.Equal({"-259", "9"}, {Text(f, "lblEEnges2"), Text(f, "lblEFehlSat2")})
             Assert.Equal(Color.Red, Teil(f, "lblEEnges2").ForeColor)
+            ' Above 120 degrees with no satellites, and with the satellite box emptied again.
+            Setze(f, "txtProdM3", "10", "txtProdT3", "200", "txtProdSSat3", "0", "txtProdSSat2", "10")
+            Klick(f, "mitPreloader")
+            Setze(f, "txtProdSSat2", "")
+            Klick(f, "mitPreloader")
+            Assert.Equal({"-259", "0", "-259"}, {Text(f, "lblEEnges3"), Text(f, "lblEPSat2"), Text(f, "lblEEnges2")})
         End Using
     End Sub
 
