@@ -162,11 +162,18 @@ Partial Public Class Form1
 #Region " Statsberechnung"
 
     ''' <summary>
-    ''' Each count is written only when its resource thresholds are met. Otherwise the label keeps
-    ''' its earlier value, because nothing clears it first.
+    ''' Each count is written only when its resource thresholds are met. Otherwise the label shows
+    ''' the 0 it is cleared to first.
     ''' </summary>
     Private Sub StatistikBerech()
         On Error Resume Next
+        Dim lblS As Label
+        For Each lblS In New Label() {lblSLJgr, lblSSchwJgr, lblSKreuz, lblSSchlachter, lblSBomber, lblSZerst, lblSRacks, lblLLaser, lblSschwL, lblSIonen, lblSGauss, lblSPlasma}
+            lblS.Text = 0
+        Next
+        For Each lblS In New Label() {lblSLJgrF, lblSSchwJgrF, lblSKreuzF, lblSSchlachterF, lblSBomberF, lblSZerstF, lblSRacksF, lblLLaserF, lblSschwLF, lblSIonenF, lblSGaussF, lblSPlasmaF}
+            lblS.Text = ""
+        Next
         '--------------------------1Metalzeichung---------------------------------
         '   Ships:Leichter Jäger Kosten:3000Met-1000Krist-0Deut--Conv:
         '   lblSMet/3000>lblSKrist/1000 ==> lblSLJgr=Ceil(lblSKrist/1000;0)
@@ -197,9 +204,9 @@ Partial Public Class Form1
         '   Ships:Leichter Kreuzer 20000Met-7000Krist-2000Deut--Conv:
         '   lblSMet/20000>lblSKrist/7000 ==> lblSKreuz=Ceil(lblSKrist/7000;0)
         '                                lblSMet/20000<=lblSKrist/7000==> lblSKreuz=Ceil(lblSMet/20000;0)
-        If CType(lblSMet.Text, Double) >= 20000 And CType(lblSKrist.Text, Double) >= 7000 Then
-            ' For three-resource ships, deuterium is only compared when metal has the higher
-            ' ratio. Otherwise the metal count is used directly.
+        If CType(lblSMet.Text, Double) >= 20000 And CType(lblSKrist.Text, Double) >= 7000 And CType(lblSDeut.Text, Double) >= 2000 Then
+            ' For three-resource ships, deuterium is compared with whichever of metal and crystal
+            ' has the lower ratio.
             If CType(lblSMet.Text, Double) / 20000 > CType(lblSKrist.Text, Double) / 7000 Then
                 If CType(lblSKrist.Text, Double) / 7000 > CType(lblSDeut.Text, Double) / 2000 Then
                     Me.lblSKreuz.Text = Ceil(CType(lblSDeut.Text, Double) / 2000, 0).ToString("###,###,###")
@@ -209,8 +216,13 @@ Partial Public Class Form1
                     Me.lblSKreuzF.Text = "Metall"
                 End If
             Else
-                Me.lblSKreuz.Text = Ceil(CType(lblSMet.Text, Double) / 20000, 0).ToString("###,###,###")
-                Me.lblSKreuzF.Text = "Deuterium"
+                If CType(lblSMet.Text, Double) / 20000 > CType(lblSDeut.Text, Double) / 2000 Then
+                    Me.lblSKreuz.Text = Ceil(CType(lblSDeut.Text, Double) / 2000, 0).ToString("###,###,###")
+                    Me.lblSKreuzF.Text = "Kristall"
+                Else
+                    Me.lblSKreuz.Text = Ceil(CType(lblSMet.Text, Double) / 20000, 0).ToString("###,###,###")
+                    Me.lblSKreuzF.Text = "Deuterium"
+                End If
             End If
         End If
         '   Ships:Schlachtschiff 40000Met-20000Krist-7000Deut--Conv:
@@ -238,8 +250,13 @@ Partial Public Class Form1
                     Me.lblSBomberF.Text = "Metall"
                 End If
             Else
-                Me.lblSBomber.Text = Ceil(CType(lblSMet.Text, Double) / 50000, 0).ToString("###,###,###")
-                Me.lblSBomberF.Text = "Deuterium"
+                If CType(lblSMet.Text, Double) / 50000 > CType(lblSDeut.Text, Double) / 15000 Then
+                    Me.lblSBomber.Text = Ceil(CType(lblSDeut.Text, Double) / 15000, 0).ToString("###,###,###")
+                    Me.lblSBomberF.Text = "Kristall"
+                Else
+                    Me.lblSBomber.Text = Ceil(CType(lblSMet.Text, Double) / 50000, 0).ToString("###,###,###")
+                    Me.lblSBomberF.Text = "Deuterium"
+                End If
             End If
         End If
         '   Ships:Zerstörer 60000Met-50000Krist-15000Deut--Conv:
@@ -255,8 +272,13 @@ Partial Public Class Form1
                     Me.lblSZerstF.Text = "Metall"
                 End If
             Else
-                Me.lblSZerst.Text = Ceil(CType(lblSMet.Text, Double) / 60000, 0).ToString("###,###,###")
-                Me.lblSZerstF.Text = "Deuterium"
+                If CType(lblSMet.Text, Double) / 60000 > CType(lblSDeut.Text, Double) / 15000 Then
+                    Me.lblSZerst.Text = Ceil(CType(lblSDeut.Text, Double) / 15000, 0).ToString("###,###,###")
+                    Me.lblSZerstF.Text = "Kristall"
+                Else
+                    Me.lblSZerst.Text = Ceil(CType(lblSMet.Text, Double) / 60000, 0).ToString("###,###,###")
+                    Me.lblSZerstF.Text = "Deuterium"
+                End If
             End If
         End If
         '--------------------------2Kristallzeichung------------------------------
@@ -316,8 +338,13 @@ Partial Public Class Form1
                     Me.lblSGaussF.Text = "Metall"
                 End If
             Else
-                Me.lblSGauss.Text = Ceil(CType(lblSMet.Text, Double) / 20000, 0).ToString("###,###,###")
-                Me.lblSGaussF.Text = "Deuterium"
+                If CType(lblSMet.Text, Double) / 20000 > CType(lblSDeut.Text, Double) / 2000 Then
+                    Me.lblSGauss.Text = Ceil(CType(lblSDeut.Text, Double) / 2000, 0).ToString("###,###,###")
+                    Me.lblSGaussF.Text = "Kristall"
+                Else
+                    Me.lblSGauss.Text = Ceil(CType(lblSMet.Text, Double) / 20000, 0).ToString("###,###,###")
+                    Me.lblSGaussF.Text = "Deuterium"
+                End If
             End If
         End If
         '   Ships:Plasmawerfer 50000Met-50000Krist-30000Deut--Conv:
@@ -334,8 +361,13 @@ Partial Public Class Form1
                     Me.lblSPlasmaF.Text = "Metall"
                 End If
             Else
-                Me.lblSPlasma.Text = Ceil(CType(lblSMet.Text, Double) / 50000, 0).ToString("###,###,###")
-                Me.lblSPlasmaF.Text = "Deuterium"
+                If CType(lblSMet.Text, Double) / 50000 > CType(lblSDeut.Text, Double) / 30000 Then
+                    Me.lblSPlasma.Text = Ceil(CType(lblSDeut.Text, Double) / 30000, 0).ToString("###,###,###")
+                    Me.lblSPlasmaF.Text = "Kristall"
+                Else
+                    Me.lblSPlasma.Text = Ceil(CType(lblSMet.Text, Double) / 50000, 0).ToString("###,###,###")
+                    Me.lblSPlasmaF.Text = "Deuterium"
+                End If
             End If
         End If
     End Sub

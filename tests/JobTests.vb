@@ -203,12 +203,18 @@ Public Class JobTests
     <Fact>
     Public Sub Statistik_Schiffe_aus_der_Produktion_eines_Planeten()
         Using f As Form1 = Starten()
-            Setze(f, "txtProdP1", "Heimat", "txtProdM1", "10", "txtProdK1", "10", "txtProdT1", "40", "txtPtage", "1", "txtPstunde", "0")
+            Setze(f, "txtProdP1", "Heimat", "txtProdP2", "Zweit", "txtProdM1", "10", "txtProdK1", "10", "txtProdT1", "40", "txtPtage", "1", "txtPstunde", "0")
             Klick(f, "mitPreloader")
             Waehle(f, "lstSAusw", "Heimat", "lblSBerech_Click")
             Assert.Equal({"19.154", "12.689"}, {Text(f, "lblSMet"), Text(f, "lblSKrist")})
             Assert.Equal({"7", "Kristall"}, {Text(f, "lblSLJgr"), Text(f, "lblSLJgrF")})
             Assert.Equal("Produnktion - Heimat", Text(f, "grbSName"))
+            ' Deuterium is the scarcest, then a poorer planet clears the counts it cannot reach.
+            Setze(f, "lblProdMA2", "100.000", "lblProdKA2", "100.000", "lblProdDA2", "4.000")
+            Waehle(f, "lstSAusw", "Zweit", "lblSBerech_Click")
+            Assert.Equal({"2", "2"}, {Text(f, "lblSKreuz"), Text(f, "lblSGauss")})
+            Waehle(f, "lstSAusw", "Heimat", "lblSBerech_Click")
+            Assert.Equal({"0", "", "0", "7"}, {Text(f, "lblSKreuz"), Text(f, "lblSKreuzF"), Text(f, "lblSGauss"), Text(f, "lblSLJgr")})
         End Using
     End Sub
 
