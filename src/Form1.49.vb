@@ -213,12 +213,17 @@ Partial Public Class Form1
             'Ad. Forschungszentrum
             PkteAdSp = (((2 ^ Val(m_TextPAdSp(i).Text)) * 60000) - 60000)
             'Sonnensatelliten
+            ' Cleared first, so an empty satellite box counts 0 and not the previous planet's.
+            PkteKSat = 0
             PkteKSat = m_TextPSSat(i).Text * 2500
             ' The doubling buildings above use base·(2^n − 1), the sum of base·2^(k−1) for levels
             ' 1 to n. Roboter level 3 gives 520·7 = 3640. The total is divided by 1000 and
-            ' rounded. The "###,###,###" format turns 0 into an empty string, and this label is
-            ' not reset afterwards.
+            ' rounded. The "###,###,###" format turns 0 into an empty string, so "0" is written
+            ' instead.
             m_lblPPunkteG(i).Text = CStr(Round((PkteKSat + PkteBgw + PkteKrgw + PkteDeutgw + PkteSolgw + PkteFugw + PkteRo + PkteTerSp + PkteAdSp + PkteNa + PkteRa + PkteFo + PkteMSp + PkteKSp + PkteDSp + PkteRSp) / 1000, 0).ToString("###,###,###"))
+            If m_lblPPunkteG(i).Text = "" Then
+                m_lblPPunkteG(i).Text = 0
+            End If
         Next
         'Verteidigung
         For i = 0 To m_TextPlan.Length - 1
@@ -254,6 +259,9 @@ Partial Public Class Form1
                 ' The planet variable names are reused here as scratch values for the moon
                 ' facilities. PkteTran is the metal store, PkteBasis the Phalanx, and so on.
                 m_lblPPunkteM(i).Text = CStr(Round((PkteBgw + PkteRaum + PkteTran + PkteEnergie + PkteGebaeu + PkteGeb + PkteBasis + PkteSprung) / 1000, 0).ToString("###,###,###"))
+                If m_lblPPunkteM(i).Text = "" Then
+                    m_lblPPunkteM(i).Text = 0
+                End If
             End If
         Next
         'Verteidigung Monde
@@ -270,9 +278,9 @@ Partial Public Class Form1
         Next
         'Punkte Planeten gesamt
         For i = 0 To (m_TextPlan.Length - 1)
-            ' The four parts are read back from their label text with Val, so the total is in
-            ' thousands, like its parts. Val("") counts an empty label as 0.
-            m_lblPPunkte(i).Text = CStr(Round(Val(m_lblPPunkteG(i).Text) + Val(m_lblPPunkteV(i).Text) + Val(m_lblPPunkteM(i).Text) + Val(m_lblPPunkteMV(i).Text), 0).ToString("###,###,###"))
+            ' The four parts are read back from their grouped label text with CDbl, so the total
+            ' is in thousands, like its parts.
+            m_lblPPunkte(i).Text = CStr(Round(CDbl(m_lblPPunkteG(i).Text) + CDbl(m_lblPPunkteV(i).Text) + CDbl(m_lblPPunkteM(i).Text) + CDbl(m_lblPPunkteMV(i).Text), 0).ToString("###,###,###"))
         Next
 
     End Sub

@@ -144,9 +144,11 @@ Partial Public Class Form1
         Next
 
         lblPuGes.Text = (CDbl(lblPuGesFor.Text) + CDbl(lblPuGesPlan.Text) + CDbl(lblPuGesFlo.Text)).ToString("###,###,###")
+        If lblPuGes.Text = "" Then lblPuGes.Text = 0
 
         ' Shows the same value as lblPuGes.
         lblUPunkteGes.Text = (CDbl(lblPuGes.Text)).ToString("###,###,###")
+        If lblUPunkteGes.Text = "" Then lblUPunkteGes.Text = 0
 
     End Sub
 

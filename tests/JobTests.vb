@@ -230,6 +230,14 @@ Public Class JobTests
             Assert.Equal({"1.604", "+ 50%", "250", "1"}, {Text(f, "lblUPunkteGes"), Text(f, "lblUAngriff"), Text(f, "lblGesFl1"), Text(f, "lblPSchnitt5")})
             ' With no moon ticked, the moon averages are 0.
             Assert.Equal("0", Text(f, "lblMSRobo"))
+            ' Parts of 1000 and more, and an empty satellite box on the next planet.
+            Setze(f, "txtProdRo1", "12", "txtProdSSat1", "400", "txtProdSSat2", "")
+            Klick(f, "mitPreloader")
+            Assert.Equal({"3.130", "3.150", "0"}, {Text(f, "lblPPunkteG1"), Text(f, "lblPPunkte1"), Text(f, "lblPPunkteG2")})
+            ' With no points left, the totals show 0.
+            Setze(f, "txtProdRo1", "0", "txtProdSSat1", "0", "txtP3Ra1", "0", "txtFStufe1", "0", "txtFStufe3", "0", "txtFlKlTrans1", "0", "txtMKTrans1", "0")
+            Klick(f, "mitPreloader")
+            Assert.Equal({"0", "0"}, {Text(f, "lblPuGes"), Text(f, "lblUPunkteGes")})
         End Using
     End Sub
 
